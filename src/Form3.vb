@@ -3,6 +3,8 @@ Public Class Form3
         Tbl_customerTableAdapter1.Fill(Customer_vbDataSet1.tbl_customer)
         ' Must follow Fill, which clears the table first and would drop the new row.
         BindingSource1.AddNew()
+        ' Mono's AddNew leaves the position where it was: move onto the new row.
+        BindingSource1.MoveLast()
         Me.Text = "【" + Application.ProductName + "】" + "新規"
     End Sub
 
