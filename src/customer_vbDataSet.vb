@@ -1,7 +1,5 @@
-Imports MySqlConnector
-
 ' The typed data set of tbl_customer, with the members the forms call.
-Partial Public Class customer_vbDataSet
+Public Class customer_vbDataSet
     Inherits DataSet
 
     Public ReadOnly Property tbl_customer As New tbl_customerDataTable()
@@ -30,8 +28,6 @@ End Class
 Namespace customer_vbDataSetTableAdapters
     ' Reads and writes tbl_customer in MariaDB.
     Public Class tbl_customerTableAdapter
-        Inherits System.ComponentModel.Component
-
         Public Property ClearBeforeFill As Boolean = True
 
         Private Function CreateAdapter() As MySqlDataAdapter
