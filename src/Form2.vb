@@ -11,7 +11,7 @@ Public Class Form2
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim id = BindingSource1.Current("customer_id")
+        Dim id = BindingSource1.Current?("customer_id")
         Using form As New Form4
             ' Runs after Form4's own Load has filled its table: moves it to the selected customer.
             AddHandler form.Load, Sub() form.BindingSource1.Position = form.BindingSource1.Find("customer_id", id)

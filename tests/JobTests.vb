@@ -37,7 +37,7 @@ Public Class JobTests
         Dim answered = False
         Dim handler As EventHandler =
             Sub()
-                Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                Dim dialog = Application.OpenForms.OfType(Of T)().LastOrDefault()
                 If dialog IsNot Nothing AndAlso dialog.Visible AndAlso Not answered Then
                     answered = True
                     answer(dialog)
@@ -100,6 +100,21 @@ Public Class JobTests
         Assert.Equal(goneId, shownId)
         Assert.Equal(0L, CountOf(goneName))
         Assert.Equal(1L, CountOf(keptName))
+        Assert.DoesNotContain(goneName, Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("customer_name").Value)))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteCustomer_RefusedByTheDatabase_ShowsTheErrorAndReloads()
+        Dim goneName = "gone-" & Guid.NewGuid().ToString("N")
+        Dim goneId = AddCustomer(goneName)
+        Form2.Show()
+        Form2.DataGridView1.CurrentCell = Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("customer_name").Value.Equals(goneName)).Cells(0)
+        ClickWithDialog(Of Form4)(Form2.Button2,
+            Sub(form)
+                ' Another user deletes the customer first: the delete affects no row.
+                Query("DELETE FROM tbl_customer WHERE customer_id = @p0", goneId)
+                ClickWithDialog(Of Form)(form.Button1, Sub(message) message.Close())
+            End Sub)
         Assert.DoesNotContain(goneName, Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("customer_name").Value)))
     End Sub
 
