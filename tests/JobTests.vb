@@ -32,7 +32,12 @@ Public Class JobTests
         Return CLng(Query("SELECT COUNT(*) FROM tbl_customer WHERE customer_name = @p0", name))
     End Function
 
-    ' Clicks a button of Form2 whose dialog is answered by the given action once it is open.
+    ' The customer names that Form2's list shows.
+    Private Function ListedNames() As List(Of String)
+        Return Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("customer_name").Value)).ToList()
+    End Function
+
+    ' Clicks a button whose dialog is answered by the given action once it is open.
     Private Sub ClickWithDialog(Of T As Form)(button As Button, answer As Action(Of T))
         Dim answered = False
         Dim handler As EventHandler =
@@ -57,7 +62,7 @@ Public Class JobTests
         Dim name = "start-" & Guid.NewGuid().ToString("N")
         AddCustomer(name)
         Form2.Show()
-        Dim names = Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("customer_name").Value)).ToList()
+        Dim names = ListedNames()
         Assert.Equal(CLng(Query("SELECT COUNT(*) FROM tbl_customer")), names.Count)
         Assert.Contains(name, names)
     End Sub
@@ -100,7 +105,7 @@ Public Class JobTests
         Assert.Equal(goneId, shownId)
         Assert.Equal(0L, CountOf(goneName))
         Assert.Equal(1L, CountOf(keptName))
-        Assert.DoesNotContain(goneName, Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("customer_name").Value)))
+        Assert.DoesNotContain(goneName, ListedNames())
     End Sub
 
     <Fact>
@@ -115,7 +120,7 @@ Public Class JobTests
                 Query("DELETE FROM tbl_customer WHERE customer_id = @p0", goneId)
                 ClickWithDialog(Of Form)(form.Button1, Sub(message) message.Close())
             End Sub)
-        Assert.DoesNotContain(goneName, Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("customer_name").Value)))
+        Assert.DoesNotContain(goneName, ListedNames())
     End Sub
 
     <Fact>
