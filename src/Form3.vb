@@ -18,9 +18,9 @@ Public Class Form3
         End If
 
         Form2.Form2_Load(sender, e)
-        Dim row As Long
+        Dim row As Integer
         Dim i As Integer
-        Dim last As Long
+        Dim last As Integer
         ' Walks the current cell down to the last row, then selects that row.
         row = Form2.DataGridView1.Rows.Count - 1
         last = Form2.DataGridView1.Rows.Count - 1
@@ -31,7 +31,7 @@ Public Class Form3
                 Exit For
             End If
         Next
-        Form2.DataGridView1.Rows(CInt(row)).Selected = True
+        Form2.DataGridView1.Rows(row).Selected = True
 
         Me.DialogResult = DialogResult.OK
         Close()
