@@ -1,6 +1,6 @@
-' One test a job, through the program's own forms, and the table adapter's rule they rest on,
+' A test for each thing the program does, through its own forms, and the table adapter's rule they rest on,
 ' against the MariaDB database that .ci/run sets up.
-Public Class JobTests
+Public Class CustomerRegisterTests
     Implements IDisposable
 
     Private ReadOnly Property Form2 As Form2
