@@ -37,6 +37,11 @@ Public Class CustomerRegisterTests
         Return Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("customer_name").Value)).ToList()
     End Function
 
+    ' Makes the listed customer of that name Form2's current row.
+    Private Sub SelectListed(name As String)
+        Form2.DataGridView1.CurrentCell = Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("customer_name").Value.Equals(name)).Cells(0)
+    End Sub
+
     ' Clicks a button whose dialog is answered by the given action once it is open.
     Private Sub ClickWithDialog(Of T As Form)(button As Button, answer As Action(Of T))
         Dim answered = False
@@ -94,8 +99,7 @@ Public Class CustomerRegisterTests
         AddCustomer(keptName)
         Dim goneId = AddCustomer(goneName)
         Form2.Show()
-        Dim row = Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("customer_name").Value.Equals(goneName))
-        Form2.DataGridView1.CurrentCell = row.Cells(0)
+        SelectListed(goneName)
         Dim shownId As Object = Nothing
         ClickWithDialog(Of Form4)(Form2.Button2,
             Sub(form)
@@ -113,7 +117,7 @@ Public Class CustomerRegisterTests
         Dim goneName = "gone-" & Guid.NewGuid().ToString("N")
         Dim goneId = AddCustomer(goneName)
         Form2.Show()
-        Form2.DataGridView1.CurrentCell = Form2.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("customer_name").Value.Equals(goneName)).Cells(0)
+        SelectListed(goneName)
         ClickWithDialog(Of Form4)(Form2.Button2,
             Sub(form)
                 ' Another user deletes the customer first: the delete affects no row.
